@@ -14,7 +14,7 @@ namespace WindowsApplication1 {
             InitializeComponent();
         }
 
-        private void Button2_Click(object sender, EventArgs e) {
+        protected virtual void Button2_Click(object sender, EventArgs e) {
             
         }
 
