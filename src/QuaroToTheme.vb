@@ -126,12 +126,14 @@ Public Class QuaroToThemeContainer
         form.FormBorderStyle = BorderStyle
         form.StartPosition = StartPosition
         form.TransparencyKey = TransparencyKey
-        AddHandler form.SizeChanged, AddressOf FitMaximized
+        AddHandler form.SizeChanged, AddressOf FitForm
     End Sub
 
-    'SmartBounds: a maximized form keeps to the working area of the screen it is on.
-    Private Sub FitMaximized(ByVal sender As Object, ByVal e As EventArgs)
+    'Filling the form at every size (Mono's layout doesn't size an AutoSize form's docked child);
+    'with SmartBounds, a maximized form keeps to the working area of the screen it is on.
+    Private Sub FitForm(ByVal sender As Object, ByVal e As EventArgs)
         Dim form As Form = DirectCast(sender, Form)
+        If Dock = DockStyle.Fill Then Size = form.ClientSize
         Dim area As Rectangle = Screen.FromControl(form).WorkingArea
         If SmartBounds AndAlso form.WindowState = FormWindowState.Maximized AndAlso form.Bounds <> area Then form.Bounds = area
     End Sub
