@@ -217,7 +217,7 @@ Public Class QuaroToControlBox
         Dim form As Form = FindForm()
         Select Case ButtonAt(e.X)
             Case 0 : form.Close()
-            Case 1 : If form.MaximizeBox Then form.WindowState = If(form.WindowState = FormWindowState.Maximized, FormWindowState.Normal, FormWindowState.Maximized)
+            Case 1 : form.WindowState = If(form.WindowState = FormWindowState.Maximized, FormWindowState.Normal, FormWindowState.Maximized)
             Case 2 : form.WindowState = FormWindowState.Minimized
         End Select
     End Sub

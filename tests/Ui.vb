@@ -6,10 +6,15 @@ Public MustInherit Class Ui
 
     Private Shared ReadOnly Hidden As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
 
+    'Raises c's mouse event (OnMouseDown, OnMouseMove, ...) with the left button at x, y.
+    Protected Shared Sub Mouse(ByVal c As Control, ByVal name As String, ByVal x As Integer, Optional ByVal y As Integer = 1)
+        GetType(Control).GetMethod(name, Hidden).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+    End Sub
+
     'Click, then MouseClick at x, as a left click raises them.
     Protected Shared Sub Click(ByVal c As Control, Optional ByVal x As Integer = 1)
         GetType(Control).GetMethod("OnClick", Hidden).Invoke(c, {EventArgs.Empty})
-        GetType(Control).GetMethod("OnMouseClick", Hidden).Invoke(c, {New MouseEventArgs(MouseButtons.Left, 1, x, 1, 0)})
+        Mouse(c, "OnMouseClick", x)
     End Sub
 
     'Runs act, closing every message box that it opens; gives their titles in order.
