@@ -129,11 +129,11 @@ Public Class QuaroToThemeContainer
         AddHandler form.SizeChanged, AddressOf FitForm
     End Sub
 
-    'Filling the form at every size (Mono's layout doesn't size an AutoSize form's docked child);
+    'Filling the shown form at every size (Mono's layout doesn't size an AutoSize form's docked child);
     'with SmartBounds, a maximized form keeps to the working area of the screen it is on.
     Private Sub FitForm(ByVal sender As Object, ByVal e As EventArgs)
         Dim form As Form = DirectCast(sender, Form)
-        If Dock = DockStyle.Fill Then Size = form.ClientSize
+        If Dock = DockStyle.Fill AndAlso form.IsHandleCreated Then Size = form.ClientSize
         Dim area As Rectangle = Screen.FromControl(form).WorkingArea
         If SmartBounds AndAlso form.WindowState = FormWindowState.Maximized AndAlso form.Bounds <> area Then form.Bounds = area
     End Sub
