@@ -55,7 +55,7 @@ Public Class Login
         Else
             MsgBox("You Have Successfully been logged into QuaroTo!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "-Login Successful-")
             Main.Show()
-            Main.WebBrowser1.Navigate("http://quaroto.com/mobile/mini/index.php?username=" + TextBox1.Text + "&apiToken=" + TextBox2.Text)
+            Main.WebBrowser1.Navigate("https://quaroto.com/mobile/mini/index.php?username=" + Uri.EscapeDataString(TextBox1.Text) + "&apiToken=" + Uri.EscapeDataString(TextBox2.Text))
         End If
 
     End Sub
