@@ -4,7 +4,7 @@ using System.Windows.Forms;
 
 namespace WindowsApplication1 {
     public partial class Form1 : System.Windows.Forms.Form {
-        private static List<global::System.WeakReference> __ENCList = new List<global::System.WeakReference>();
+        private static List<WeakReference> __ENCList = new List<WeakReference>();
 
         [global::System.Diagnostics.DebuggerNonUserCode()]
         public Form1() {
@@ -34,23 +34,22 @@ namespace WindowsApplication1 {
                 // capacity shrinks to the live count. Example: 4 entries, 1 alive, leaves Count 1,
                 // Capacity 1, then Add regrows it.
                 if (__ENCList.Count == __ENCList.Capacity) {
-                    int num = 0;
-                    int num2 = checked(__ENCList.Count - 1);
-                    int num3 = num;
-                    while (num3 <= num2) {
-                        global::System.WeakReference weakReference = __ENCList[num3];
-                        if (weakReference.IsAlive) {
-                            if (num3 != num) {
-                                __ENCList[num] = __ENCList[num3];
+                    int liveCount = 0;
+                    int lastIndex = __ENCList.Count - 1;
+                    int index = 0;
+                    while (index <= lastIndex) {
+                        if (__ENCList[index].IsAlive) {
+                            if (index != liveCount) {
+                                __ENCList[liveCount] = __ENCList[index];
                             }
-                            num = checked(num + 1);
+                            liveCount++;
                         }
-                        num3 = checked(num3 + 1);
+                        index++;
                     }
-                    __ENCList.RemoveRange(num, checked(__ENCList.Count - num));
+                    __ENCList.RemoveRange(liveCount, __ENCList.Count - liveCount);
                     __ENCList.Capacity = __ENCList.Count;
                 }
-                __ENCList.Add(new global::System.WeakReference(global::System.Runtime.CompilerServices.RuntimeHelpers.GetObjectValue(value)));
+                __ENCList.Add(new WeakReference(value));
             }
         }
 
