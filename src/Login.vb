@@ -48,9 +48,9 @@ Public Class Login
 
 
         If TextBox1.Text = "" Or TextBox2.Text = "" Then
-            MsgBox("You can not Leave the Username or API field Blank.", , )
+            MsgBox("You can not Leave the Username or API field Blank.")
             If TextBox2.Text = "" Then
-                MsgBox("To get the API, log in at quaroto.com to get it.", , )
+                MsgBox("To get the API, log in at quaroto.com to get it.")
             End If
         Else
             MsgBox("You Have Successfully been logged into QuaroTo!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "-Login Successful-")
